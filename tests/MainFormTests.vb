@@ -123,4 +123,11 @@ Public Class MainFormTests
             Next
         Next
     End Sub
+
+    <Fact>
+    Public Sub InterfaceeinstellungenShowsTheEinstellungenTab()
+        Member("tabpage").SelectedTab = Member("interface")
+        Member("prefs").PerformClick()
+        Assert.Same(Member("preferences"), Member("tabpage").SelectedTab)
+    End Sub
 End Class

@@ -301,6 +301,7 @@ Partial Class MainForm
 		'
 		Me.prefs.Index = 0
 		Me.prefs.Text = "Interfaceeinstellungen"
+		AddHandler Me.prefs.Click, AddressOf Me.PrefsClick
 		'
 		'preferences
 		'

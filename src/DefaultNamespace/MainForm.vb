@@ -205,6 +205,10 @@ Public Class MainForm
     End Sub
 #End Region
 
+    Private Sub PrefsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Me.tabpage.SelectedTab = Me.preferences
+    End Sub
+
     Private Sub MainFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
