@@ -66,14 +66,19 @@ Public Class MainFormTests
     Public Sub TrennenStopsPollingAndClosesTheInterface()
         Connect("com2")
         Click("trennen")
+        ' Once disconnected, a motor button reaches the interface no more.
+        Member("tabpage").SelectedTab = Member("interface")
+        Click("m1links")
+        Assert.Equal(Dir.Stop, Ft().MotorDir(1))
         Assert.False(Member("timer1").Enabled)
         Assert.Null(Ft().OpenPort)
         Assert.Equal(Color.Red, Member("status").BackColor)
         Assert.Equal("Keine Verbindung zum Interface hergestellt!", Member("status").Text)
     End Sub
 
-    ' Gives each motor's speed bar a value of its own, then clicks its L, R and S buttons.
+    ' Connects, gives each motor's speed bar a value of its own, then clicks its L, R and S buttons.
     Private Sub CheckMotors(ByVal tab As String, ByVal first As Integer, ByVal left As String, ByVal right As String, ByVal stopButton As String)
+        Connect("com1")
         Member("tabpage").SelectedTab = Member(tab)
         For motor As Integer = first To first + 3
             Dim speed As Integer = motor + 5

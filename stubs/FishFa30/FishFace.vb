@@ -1,6 +1,7 @@
 ' Stand-in for the FishFa30 driver and the device it drives: the fischertechnik Intelligent
 ' Interface with its extension module on COM1-COM4 or LPT1-LPT2, which this machine lacks.
-' It keeps the interface's state in memory and writes each motor command to standard output.
+' It keeps the interface's state in memory and writes each motor command that reaches it, while a
+' port is open, to standard output.
 ' Its device side (Inputs and Analog to set, OpenPort, MotorDir and MotorSpeed to read) is public,
 ' so that a test can play the device.
 Namespace FishFa30
@@ -88,8 +89,12 @@ Public Class FishFace
         Return Analog(input)
     End Function
 
-    ''' <summary>Without a speed, as the stop buttons call it, the speed is 0.</summary>
+    ''' <summary>
+    ''' Without a speed, as the stop buttons call it, the speed is 0. While the port is closed no
+    ''' command reaches the interface.
+    ''' </summary>
     Public Sub SetMotor(ByVal motor As Nr, ByVal direction As Dir, Optional ByVal speed As Integer = 0)
+        If Not openedPort.HasValue Then Return
         MotorDir(motor) = direction
         MotorSpeed(motor) = speed
         Console.WriteLine("M{0} {1} {2}", CInt(motor), direction, speed)
