@@ -98,54 +98,53 @@ Public Class MainForm
 #Region "Motoren"
 #Region "M1"
     Private Sub M1linksClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' The L buttons use direction 1 and the R buttons use direction 2. Speed is the track-bar
-        ' value, which its Minimum and Maximum keep within 1 to 15.
-        ft.SetMotor(1, 1, Me.speedm1.Value)
+        ' Speed is the track-bar value, which its Minimum and Maximum keep within 1 to 15.
+        ft.SetMotor(Nr.M1, Dir.Left, Me.speedm1.Value)
     End Sub
 
     Private Sub M1stopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ' Stop goes through the Nr and Dir enums and passes no speed.
+        ' Stop passes no speed.
         ft.SetMotor(Nr.M1, Dir.Stop)
     End Sub
 
     Private Sub M1rechtsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(1, 2, Me.speedm1.Value)
+        ft.SetMotor(Nr.M1, Dir.Right, Me.speedm1.Value)
     End Sub
 #End Region
 
 #Region "M2"
     Private Sub M2linksClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(2, 1, Me.speedm2.Value)
+        ft.SetMotor(Nr.M2, Dir.Left, Me.speedm2.Value)
     End Sub
     Private Sub M2stopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ft.SetMotor(Nr.M2, Dir.Stop)
     End Sub
     Private Sub M2rechtsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(2, 2, Me.speedm2.Value)
+        ft.SetMotor(Nr.M2, Dir.Right, Me.speedm2.Value)
     End Sub
 #End Region
 
 #Region "M3"
     Private Sub M3linksClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(3, 1, Me.speedm3.Value)
+        ft.SetMotor(Nr.M3, Dir.Left, Me.speedm3.Value)
     End Sub
     Private Sub M3stopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ft.SetMotor(Nr.M3, Dir.Stop)
     End Sub
     Private Sub M3rechtsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(3, 2, Me.speedm3.Value)
+        ft.SetMotor(Nr.M3, Dir.Right, Me.speedm3.Value)
     End Sub
 #End Region
 
 #Region "M4"
     Private Sub M4linksClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(4, 1, Me.speedm4.Value)
+        ft.SetMotor(Nr.M4, Dir.Left, Me.speedm4.Value)
     End Sub
     Private Sub M4stopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ft.SetMotor(Nr.M4, Dir.Stop)
     End Sub
     Private Sub M4rechtsClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        ft.SetMotor(4, 2, Me.speedm4.Value)
+        ft.SetMotor(Nr.M4, Dir.Right, Me.speedm4.Value)
     End Sub
 #End Region
 
@@ -154,10 +153,10 @@ Public Class MainForm
     ''' M5 to M8 follow the same pattern, using the controls on the Extension Modul tab.
     ''' </summary>
     Private Sub Lm5Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(5, 1, Me.speedm5.Value)
+        Me.ft.SetMotor(Nr.M5, Dir.Left, Me.speedm5.Value)
     End Sub
     Private Sub Rm5Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(5, 2, Me.speedm5.Value)
+        Me.ft.SetMotor(Nr.M5, Dir.Right, Me.speedm5.Value)
     End Sub
     Private Sub Sm5Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.ft.SetMotor(Nr.M5, Dir.Stop)
@@ -166,13 +165,13 @@ Public Class MainForm
 
 #Region "M6"
     Private Sub Lm6Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(6, 1, Me.speedm6.Value)
+        Me.ft.SetMotor(Nr.M6, Dir.Left, Me.speedm6.Value)
     End Sub
     Private Sub Sm6Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.ft.SetMotor(Nr.M6, Dir.Stop)
     End Sub
     Private Sub Rm6Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(6, 2, Me.speedm6.Value)
+        Me.ft.SetMotor(Nr.M6, Dir.Right, Me.speedm6.Value)
     End Sub
 #End Region
 
@@ -181,22 +180,22 @@ Public Class MainForm
         Me.ft.SetMotor(Nr.M7, Dir.Stop)
     End Sub
     Private Sub Lm7Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(7, 1, Me.speedm7.Value)
+        Me.ft.SetMotor(Nr.M7, Dir.Left, Me.speedm7.Value)
     End Sub
     Private Sub Rm7Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(7, 2, Me.speedm7.Value)
+        Me.ft.SetMotor(Nr.M7, Dir.Right, Me.speedm7.Value)
     End Sub
 #End Region
 
 #Region "M8"
     Private Sub Lm8Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(8, 1, Me.speedm8.Value)
+        Me.ft.SetMotor(Nr.M8, Dir.Left, Me.speedm8.Value)
     End Sub
     Private Sub Sm8Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.ft.SetMotor(Nr.M8, Dir.Stop)
     End Sub
     Private Sub Rm8Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Me.ft.SetMotor(8, 2, Me.speedm8.Value)
+        Me.ft.SetMotor(Nr.M8, Dir.Right, Me.speedm8.Value)
     End Sub
 #End Region
 
